@@ -51,9 +51,13 @@ Friend Class ArithmeticCalculator
 	
 	Private Sub cmdAdd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdAdd.Click
 		lblEqual.Text = "="
-		' CSng throws InvalidCastException on empty or non-numeric input. Single keeps about seven
-		' significant digits, so 16777216 + 1 shows 16777216.
-		lblRes.Text = CStr(CSng(txtIn1.Text) + CSng(txtIn2.Text))
+		' CSng throws on empty, non-numeric or out-of-range input, and Error is shown. Single keeps about
+		' seven significant digits, so 16777216 + 1 shows 1.677722E+07.
+		Try
+			lblRes.Text = CStr(CSng(txtIn1.Text) + CSng(txtIn2.Text))
+		Catch
+			lblRes.Text = "Error"
+		End Try
 		lblOperator.Text = "+"
 	End Sub
 	
@@ -61,19 +65,31 @@ Friend Class ArithmeticCalculator
 		lblEqual.Text = "="
 		' Single division by zero never throws: 5 / 0 yields positive infinity and 0 / 0 yields
 		' NaN, and that text is shown.
-		lblRes.Text = CStr(CSng(txtIn1.Text) / CSng(txtIn2.Text))
+		Try
+			lblRes.Text = CStr(CSng(txtIn1.Text) / CSng(txtIn2.Text))
+		Catch
+			lblRes.Text = "Error"
+		End Try
 		lblOperator.Text = "/"
 	End Sub
 	
 	Private Sub cmdMult_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdMult.Click
 		lblEqual.Text = "="
-		lblRes.Text = CStr(CSng(txtIn1.Text) * CSng(txtIn2.Text))
+		Try
+			lblRes.Text = CStr(CSng(txtIn1.Text) * CSng(txtIn2.Text))
+		Catch
+			lblRes.Text = "Error"
+		End Try
 		lblOperator.Text = "x"
 	End Sub
 	
 	Private Sub cmdSub_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSub.Click
 		lblEqual.Text = "="
-		lblRes.Text = CStr(CSng(txtIn1.Text) - CSng(txtIn2.Text))
+		Try
+			lblRes.Text = CStr(CSng(txtIn1.Text) - CSng(txtIn2.Text))
+		Catch
+			lblRes.Text = "Error"
+		End Try
 		lblOperator.Text = "-"
 	End Sub
 	

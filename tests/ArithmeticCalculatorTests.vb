@@ -83,11 +83,16 @@ Public Class ArithmeticCalculatorTests
 		replacement.Dispose()
 	End Sub
 
-	<Fact> Public Sub EmptyOrNonNumericBoxThrowsInvalidCast()
+	<Fact> Public Sub EmptyNonNumericOrOutOfRangeBoxShowsError()
 		Using form = Shown("", "4")
-			Assert.Throws(Of InvalidCastException)(Sub() form.cmdAdd.PerformClick())
-			form.txtIn1.Text = "abc"
-			Assert.Throws(Of InvalidCastException)(Sub() form.cmdAdd.PerformClick())
+			For Each boxText In New String() {"", "abc", "1e39"}
+				form.txtIn1.Text = boxText
+				For Each button In New Button() {form.cmdAdd, form.cmdSub, form.cmdMult, form.cmdDiv}
+					form.lblRes.Text = ""
+					button.PerformClick()
+					Assert.Equal("Error", form.lblRes.Text)
+				Next
+			Next
 		End Using
 	End Sub
 End Class
